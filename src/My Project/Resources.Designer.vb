@@ -17,8 +17,6 @@ Namespace My.Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
@@ -29,127 +27,117 @@ Namespace My.Resources
             End Get
         End Property
 
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set(ByVal value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
-        End Property
-
         Friend ReadOnly Property backbtndark() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("backbtndark", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("backbtndark"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property backbtnlight() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("backbtnlight", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("backbtnlight"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property cornrclk() As System.IO.UnmanagedMemoryStream
             Get
-                Return ResourceManager.GetStream("cornrclk", resourceCulture)
+                Return ResourceManager.GetStream("cornrclk")
             End Get
         End Property
 
         Friend ReadOnly Property cornron() As System.IO.UnmanagedMemoryStream
             Get
-                Return ResourceManager.GetStream("cornron", resourceCulture)
+                Return ResourceManager.GetStream("cornron")
             End Get
         End Property
 
         Friend ReadOnly Property creditsbackground() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("creditsbackground", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("creditsbackground"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property enceladus() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("enceladus", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("enceladus"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property europa() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("europa", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("europa"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property ganymede() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("ganymede", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("ganymede"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property io() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("io", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("io"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property mars() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("mars", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("mars"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property missionscreendragon() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("missionscreendragon", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("missionscreendragon"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property missionscreenomega() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("missionscreenomega", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("missionscreenomega"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property moon() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("moon", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("moon"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property nextbtndark() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("nextbtndark", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("nextbtndark"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property nextbtnlight() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("nextbtnlight", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("nextbtnlight"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property omega3dbzfulltitle() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("omega3dbzfulltitle", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("omega3dbzfulltitle"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property shmroll() As System.IO.UnmanagedMemoryStream
             Get
-                Return ResourceManager.GetStream("shmroll", resourceCulture)
+                Return ResourceManager.GetStream("shmroll")
             End Get
         End Property
 
         Friend ReadOnly Property titan() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("titan", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("titan"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property venus() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("venus", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("venus"), System.Drawing.Bitmap)
             End Get
         End Property
     End Module

@@ -1,13 +1,18 @@
 Public Class MenuTests
     Inherits Screens
 
-    <Fact>
-    Public Sub OmegaSquadronButtonShowsTheListAndClosingItBringsTheMenuBack()
-        Press(Forms.MainForm, "OmegaBtn")
-        Assert.True(Forms.omegaform.Visible)
+    <Theory>
+    <InlineData("Omega")>
+    <InlineData("Dragon")>
+    <InlineData("Credits")>
+    Public Sub MenuButtonShowsItsScreenAndClosingTheScreenBringsTheMenuBack(screenName As String)
+        Dim shown As Form = Open(screenName)
+        Assert.True(shown.Visible)
         Assert.False(Forms.MainForm.Visible)
 
-        Forms.omegaform.Close()
+        ' The title bar's close box.
+        shown.Close()
         Assert.True(Forms.MainForm.Visible)
+        Assert.Null(Screen(shown.Name))
     End Sub
 End Class

@@ -14,8 +14,11 @@ Public MustInherit Class Screens
         End Get
     End Property
 
-    Protected Sub New()
+    Shared Sub New()
         NamedImages.Install()
+    End Sub
+
+    Protected Sub New()
         For Each screen As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             screen.Dispose()
         Next

@@ -129,6 +129,7 @@ Partial Class omegam05form
         Me.moonweather.Size = New System.Drawing.Size(245, 104)
         Me.moonweather.TabIndex = 36
         Me.moonweather.Text = resources.GetString("moonweather.Text")
+        Me.moonweather.Visible = False
         '
         'marsplanet
         '

@@ -13,6 +13,12 @@ Public Class MissionListTests
         Press(list, listName & "NextBtn")
         Assert.True(Screen(briefing).Visible)
         Assert.False(list.Visible)
+        ' The briefing pictures one planet, with that planet's weather beside it and no other.
+        Dim pictured As String() = Screen(briefing).Controls.Cast(Of Control)() _
+            .Where(Function(c) c.Visible AndAlso (c.Name.EndsWith("planet") OrElse c.Name.EndsWith("weather"))) _
+            .Select(Function(c) c.Name).OrderBy(Function(name) name).ToArray()
+        Assert.Equal(2, pictured.Length)
+        Assert.Equal(pictured(0).Replace("planet", "weather"), pictured(1))
 
         Screen(briefing).Close()
         Press(list, listName & "BackBtn")

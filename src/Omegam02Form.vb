@@ -29,7 +29,7 @@ Public Class omegam02form
         Try
             ' The path is quoted so a startup folder containing spaces still parses. Shell returns
             ' without waiting, so this form closes while the game runs.
-            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam02.bzn /asciisave", AppWinStyle.MinimizedFocus)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam02.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -26,7 +26,7 @@ Public Class omegam09form
         Try
             ' Wait is False, so the game starts without blocking the launcher, and this form
             ' closes straight away.
-            Shell(Application.StartupPath & "\bzone.exe" & " " & "omegam09.bzn" & " " & "/asciisave", AppWinStyle.MinimizedFocus, False)
+            Shell("""" & Application.StartupPath & "\bzone.exe""" & " " & "omegam09.bzn" & " " & "/asciisave", AppWinStyle.NormalFocus, False)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

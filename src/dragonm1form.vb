@@ -32,7 +32,7 @@ Public Class dragonm1form
             ' Shell returns once the game starts and does not wait for it to exit, so this form
             ' closes while the game runs. If bzone.exe cannot be started, the error is shown and
             ' the form still closes.
-            Shell(Application.StartupPath & "\bzone.exe dragonm1.bzn /asciisave")
+            Shell("""" & Application.StartupPath & "\bzone.exe"" dragonm1.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical)
         End Try

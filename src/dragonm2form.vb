@@ -33,7 +33,7 @@ Public Class dragonm2form
         Try
             ' Shell returns without waiting for the game, so this form closes as soon as the game
             ' starts. A launch failure is only reported, and the form still closes.
-            Shell(Application.StartupPath & "\bzone.exe " & "dragonm2.bzn /asciisave")
+            Shell("""" & Application.StartupPath & "\bzone.exe"" " & "dragonm2.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

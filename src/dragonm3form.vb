@@ -32,7 +32,7 @@ Public Class dragonm3form
         Try
             ' Shell does not wait for the game, so this form closes while it runs; launch errors
             ' are shown instead of ending the launcher.
-            Shell(Application.StartupPath & "\bzone.exe dragonm3.bzn /asciisave")
+            Shell("""" & Application.StartupPath & "\bzone.exe"" dragonm3.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

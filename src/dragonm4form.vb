@@ -50,7 +50,7 @@ Public Class dragonm4form
             ' menu returns right away. The path is quoted so a startup folder with spaces still
             ' works. If the executable is missing, Shell throws; the message is shown and the menu
             ' still comes back.
-            Shell("""" & Application.StartupPath & "\bzone.exe""" & " " & "dragonm4.bzn" & " " & "/asciisave", AppWinStyle.MinimizedFocus)
+            Shell("""" & Application.StartupPath & "\bzone.exe""" & " " & "dragonm4.bzn" & " " & "/asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try

@@ -32,7 +32,7 @@ Public Class dragonm5form
         Try
             ' Shell starts bzone.exe with this mission's map and returns without waiting for the
             ' game to exit. If the start fails, the message is shown and the form still closes.
-            Shell(Application.StartupPath & "\bzone.exe dragonm5.bzn /asciisave", AppWinStyle.MinimizedFocus)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" dragonm5.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -42,7 +42,7 @@ Public Class dragonm6form
         Try
             ' Wait is left False, so Shell returns as soon as the game starts and the -1 timeout
             ' has no effect.
-            Shell(Application.StartupPath & "\bzone.exe dragonm6.bzn /asciisave", AppWinStyle.MinimizedFocus, , -1)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" dragonm6.bzn /asciisave", AppWinStyle.NormalFocus, , -1)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
         End Try

@@ -31,7 +31,7 @@ Public Class dragonm8form
             ' Wait is False, so Shell returns as soon as the game starts and the -1 timeout has no
             ' effect; a missing bzone.exe lands in the Catch, and the screen still closes
             ' afterwards.
-            Shell(Application.StartupPath & "\bzone.exe " & "dragonm8.bzn" & " /asciisave", AppWinStyle.MinimizedFocus, False, -1)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" " & "dragonm8.bzn" & " /asciisave", AppWinStyle.NormalFocus, False, -1)
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -34,7 +34,7 @@ Public Class omegam01form
         Try
             ' Quotes keep a StartupPath with spaces as one path. Shell does not wait for the game,
             ' so the form closes while the game runs.
-            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam01.bzn /asciisave", AppWinStyle.MinimizedFocus)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam01.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             ' A failed launch only shows the error; the form still closes and the squadron menu
             ' returns.

@@ -31,7 +31,7 @@ Public Class omegam03form
             ' Shell with Wait set to False returns at once, so this screen closes while the game
             ' starts. If the launch throws, the error is shown and the screen still returns to the
             ' menu.
-            Shell(Application.StartupPath + "\bzone.exe omegam03.bzn /asciisave", AppWinStyle.MinimizedFocus, False)
+            Shell("""" + Application.StartupPath + "\bzone.exe"" omegam03.bzn /asciisave", AppWinStyle.NormalFocus, False)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

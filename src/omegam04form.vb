@@ -39,7 +39,7 @@ Partial Public Class omegam04form
 		Try
 			' Shell starts bzone.exe from the launcher's own folder and does not wait for the game
 			' to exit. If it fails, the error is shown and the form still closes.
-			Shell(Application.StartupPath & "\bzone.exe omegam04.bzn /asciisave")
+			Shell("""" & Application.StartupPath & "\bzone.exe"" omegam04.bzn /asciisave", AppWinStyle.NormalFocus)
 		Catch ex As Exception
 			MsgBox(ex.Message, MsgBoxStyle.Critical)
 		End Try

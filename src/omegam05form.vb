@@ -35,7 +35,7 @@ Public Class omegam05form
         Try
             ' Shell returns without waiting for the game, so this form closes while the game is
             ' still running. A failed start is only reported, and the form still closes.
-            Shell(Application.StartupPath & "\bzone.exe" & " omegam05.bzn /asciisave")
+            Shell("""" & Application.StartupPath & "\bzone.exe""" & " omegam05.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch err As Exception
             MsgBox(err.Message, MsgBoxStyle.Critical)
         End Try

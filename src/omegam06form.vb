@@ -55,7 +55,7 @@ Public Class omegam06form
         Try
             ' Wait is False, so Shell returns once the game starts and the list reopens while it
             ' runs; the -1 timeout only matters when waiting.
-            Shell(Application.StartupPath & "\bzone.exe omegam06.bzn /asciisave", AppWinStyle.MinimizedFocus, False, -1)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam06.bzn /asciisave", AppWinStyle.NormalFocus, False, -1)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

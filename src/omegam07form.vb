@@ -33,10 +33,10 @@ Public Class omegam07form
         Try
             ' Wait is False, so Shell returns at once and the -1 timeout has no effect; the
             ' launcher closes this form while the game keeps running.
-            Shell(Application.StartupPath &
-                  "\bzone.exe" & " " _
+            Shell("""" & Application.StartupPath &
+                  "\bzone.exe""" & " " _
                  & "omegam07.bzn" & " " _
-                 & "/asciisave",,False,-1)
+                 & "/asciisave",AppWinStyle.NormalFocus,False,-1)
         Catch ex As Exception
             ' A failed launch is only reported; the form still closes and returns to the mission
             ' list.

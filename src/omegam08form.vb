@@ -46,7 +46,7 @@ Public Class omegam08form
         Try
             ' Shell does not wait for the game to exit. A missing executable raises an exception,
             ' which is shown here, and the form still closes afterwards.
-            Shell(Application.StartupPath & "\bzone.exe omegam08.bzn /asciisave")
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam08.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical)
         End Try

@@ -35,7 +35,7 @@ Public Class omegam10form
             ' Wait is False, so Shell returns as soon as the game starts and this form closes
             ' without waiting for it. If bzone.exe is not beside the launcher, the error is shown
             ' and the menu still returns.
-            Shell(Application.StartupPath & "\bzone.exe omegam10.bzn /asciisave", AppWinStyle.MinimizedFocus, False)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam10.bzn /asciisave", AppWinStyle.NormalFocus, False)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -41,7 +41,7 @@ Public Class omegam11form
 
             ' Shell returns once the game process starts and does not wait for it to exit; a
             ' missing exe raises an exception that the Catch shows.
-            Shell(Application.StartupPath & "\bzone.exe " & "omegam11.bzn /asciisave", AppWinStyle.MinimizedFocus)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" " & "omegam11.bzn /asciisave", AppWinStyle.NormalFocus)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -31,7 +31,7 @@ Public Class omegam12form
         Try
             ' The path is quoted so a startup folder with spaces still launches, and Shell returns
             ' without waiting for the game to exit.
-            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam12.bzn /asciisave")
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam12.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -45,7 +45,7 @@ Public Class omegam13form
             ' The exe path is quoted so a startup folder containing spaces stays one program path.
             ' bzone.exe must sit beside the launcher. Shell returns without waiting, so this form
             ' closes while the game runs.
-            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam13.bzn /asciisave")
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam13.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             ' A launch failure is only reported. The form still closes below and the mission list
             ' returns.

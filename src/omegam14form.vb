@@ -45,7 +45,7 @@ Public Class omegam14form
         Try
             ' The path is quoted so a startup folder with spaces still works; Wait is False, so
             ' the launcher does not block while the game runs.
-            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam14.bzn /asciisave", AppWinStyle.MinimizedFocus, False)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam14.bzn /asciisave", AppWinStyle.NormalFocus, False)
         Catch ex As Exception
             ' A failed start is reported here, and the form still closes and returns to the
             ' mission list.

@@ -32,7 +32,7 @@ Public Class omegam15form
         Try
             ' Wait is False, so the launcher does not block while the game runs. A failed start is
             ' reported, and the form still closes and returns to the list.
-            Shell(Application.StartupPath & "\bzone.exe omegam15.bzn /asciisave", , False)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam15.bzn /asciisave", AppWinStyle.NormalFocus, False)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

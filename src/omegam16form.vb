@@ -34,7 +34,7 @@ Public Class omegam16form
         Try
             ' Shell returns without waiting for the game to exit, so this form closes while the
             ' game is still running.
-            Shell(Application.StartupPath + "\bzone.exe " + "omegam16.bzn" + " /asciisave", AppWinStyle.MinimizedFocus)
+            Shell("""" + Application.StartupPath + "\bzone.exe"" " + "omegam16.bzn" + " /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

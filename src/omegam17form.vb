@@ -27,7 +27,7 @@ Public Class omegam17form
         Try
             ' Wait is False, so the launcher does not wait for the game to exit; the mission file
             ' is passed as an argument.
-            Shell(Application.StartupPath & "\bzone.exe omegam17.bzn /asciisave", AppWinStyle.MinimizedFocus, False)
+            Shell("""" & Application.StartupPath & "\bzone.exe"" omegam17.bzn /asciisave", AppWinStyle.NormalFocus, False)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

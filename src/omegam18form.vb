@@ -44,7 +44,7 @@ Public Class omegam18form
 
         Try
             ' Shell returns once bzone.exe starts, so the menu reappears while the game runs.
-            Shell(Application.StartupPath & "\bzone.exe" & " omegam18.bzn /asciisave", AppWinStyle.MinimizedFocus)
+            Shell("""" & Application.StartupPath & "\bzone.exe""" & " omegam18.bzn /asciisave", AppWinStyle.NormalFocus)
         Catch ex As Exception
             ' A missing bzone.exe lands here, and the form still closes afterwards.
             MsgBox(ex.Message, MsgBoxStyle.Critical)

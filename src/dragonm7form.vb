@@ -25,10 +25,9 @@ Public Class dragonm7form
         ' WaitToComplete blocks until the click sound ends, so closing the form cannot cut it off.
         My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
         Try
-            ' Shell does not wait for the game to exit, so the menu returns at once. Style 1
-            ' starts the game in a normal window with focus. A missing executable throws and is
-            ' reported below.
-            Shell("""" & Application.StartupPath & "\bzone.exe"" dragonm7.bzn /asciisave", 1) 'Execute main game launcher.
+            ' Shell does not wait for the game to exit, so the menu returns at once. A missing
+            ' executable throws and is reported below.
+            Shell("""" & Application.StartupPath & "\bzone.exe"" dragonm7.bzn /asciisave", AppWinStyle.NormalFocus) 'Execute main game launcher.
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

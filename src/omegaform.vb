@@ -198,7 +198,7 @@ Public Class omegaform
             ' Items(e.Index) needs a valid row index. The text is laid out inside the row's own
             ' bounds, which the fixed ItemHeight of 15 keeps the same for every row.
             e.Graphics.DrawString(OmegaListBox.GetItemText(OmegaListBox.Items(e.Index)), _
-            e.Font, brush, CType(e.Bounds, RectangleF))
+            e.Font, brush, e.Bounds)
 
         End Using
 

@@ -1,6 +1,3 @@
-Imports System.IO.Directory
-Imports System.IO.File
-Imports System.Security.Permissions
 Public Class dragonm2form
     Private Sub dragonm2form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Set the button background images.

@@ -32,40 +32,40 @@ Public Class dragonform
 
     ''' <summary>
     ''' Opens the screen for the selected mission, checked in list order, so list index 0 is mission
-    ''' 1. Visual Basic converts each string index to an Integer.
+    ''' 1.
     ''' </summary>
     Private Sub DragonNextBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DragonNextBtn.Click
-        If DragonListBox.GetSelected("0") = True Then
+        If DragonListBox.GetSelected(0) = True Then
             ' WaitToComplete blocks until the click sound ends, so the whole sound plays before
             ' this form hides.
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm1form.Show()
             Me.Hide()
-        ElseIf DragonListBox.GetSelected("1") = True Then
+        ElseIf DragonListBox.GetSelected(1) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm2form.Show()
             Me.Hide()
-        ElseIf DragonListBox.GetSelected("2") = True Then
+        ElseIf DragonListBox.GetSelected(2) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm3form.Show()
             Me.Hide()
-        ElseIf DragonListBox.GetSelected("3") = True Then
+        ElseIf DragonListBox.GetSelected(3) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm4form.Show()
             Me.Hide()
-        ElseIf DragonListBox.GetSelected("4") = True Then
+        ElseIf DragonListBox.GetSelected(4) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm5form.Show()
             Me.Hide()
-        ElseIf DragonListBox.GetSelected("5") = True Then
+        ElseIf DragonListBox.GetSelected(5) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm6form.Show()
             Me.Hide()
-        ElseIf DragonListBox.GetSelected("6") = True Then
+        ElseIf DragonListBox.GetSelected(6) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm7form.Show()
             Me.Hide()
-        ElseIf DragonListBox.GetSelected("7") = True Then
+        ElseIf DragonListBox.GetSelected(7) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             dragonm8form.Show()
             Me.Hide()
@@ -108,7 +108,7 @@ Public Class dragonform
     ''' again. If the selection is cleared, the caption already shown stays.
     ''' </summary>
     Private Sub DragonListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DragonListBox.SelectedIndexChanged
-        If DragonListBox.GetSelected("0") = True Then
+        If DragonListBox.GetSelected(0) = True Then
             mission1capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission2capt.Visible = False
@@ -118,7 +118,7 @@ Public Class dragonform
             mission6capt.Visible = False
             mission7capt.Visible = False
             mission8capt.Visible = False
-        ElseIf DragonListBox.GetSelected("1") = True Then
+        ElseIf DragonListBox.GetSelected(1) = True Then
             mission2capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -128,7 +128,7 @@ Public Class dragonform
             mission6capt.Visible = False
             mission7capt.Visible = False
             mission8capt.Visible = False
-        ElseIf DragonListBox.GetSelected("2") = True Then
+        ElseIf DragonListBox.GetSelected(2) = True Then
             mission3capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -138,7 +138,7 @@ Public Class dragonform
             mission6capt.Visible = False
             mission7capt.Visible = False
             mission8capt.Visible = False
-        ElseIf DragonListBox.GetSelected("3") = True Then
+        ElseIf DragonListBox.GetSelected(3) = True Then
             mission4capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -148,7 +148,7 @@ Public Class dragonform
             mission6capt.Visible = False
             mission7capt.Visible = False
             mission8capt.Visible = False
-        ElseIf DragonListBox.GetSelected("4") = True Then
+        ElseIf DragonListBox.GetSelected(4) = True Then
             mission5capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -158,7 +158,7 @@ Public Class dragonform
             mission6capt.Visible = False
             mission7capt.Visible = False
             mission8capt.Visible = False
-        ElseIf DragonListBox.GetSelected("5") = True Then
+        ElseIf DragonListBox.GetSelected(5) = True Then
             mission6capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -168,7 +168,7 @@ Public Class dragonform
             mission2capt.Visible = False
             mission7capt.Visible = False
             mission8capt.Visible = False
-        ElseIf DragonListBox.GetSelected("6") = True Then
+        ElseIf DragonListBox.GetSelected(6) = True Then
             mission7capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -178,7 +178,7 @@ Public Class dragonform
             mission6capt.Visible = False
             mission2capt.Visible = False
             mission8capt.Visible = False
-        ElseIf DragonListBox.GetSelected("7") = True Then
+        ElseIf DragonListBox.GetSelected(7) = True Then
             mission8capt.Visible = True
             dragonoverviewcapt.Visible = False
             mission1capt.Visible = False

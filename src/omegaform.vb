@@ -56,12 +56,10 @@ Public Class omegaform
     Private Sub OmegaNextBtn_Click(ByVal sender As System.Object, _
                    ByVal e As System.EventArgs) Handles OmegaNextBtn.Click
 
-        ' The quoted index is converted to Integer by VB's implicit conversion, so
-        ' GetSelected("0") checks row 0. GetSelected throws ArgumentOutOfRangeException for an
-        ' index at or past Items.Count. A chain that reaches a higher index therefore needs the
+        ' GetSelected throws ArgumentOutOfRangeException for an index at or past Items.Count. A chain that reaches a higher index therefore needs the
         ' list to keep all eighteen items. Only one row can be selected here, so at most one
         ' branch matches.
-        If OmegaListBox.GetSelected("0") = True Then
+        If OmegaListBox.GetSelected(0) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             ' The briefing form is shown before this one is hidden, so some launcher window is
             ' always on screen.
@@ -72,87 +70,87 @@ Public Class omegaform
             ' Leaving here skips the fallback sound below, which is meant only for the
             ' no-selection case.
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("1") = True Then
+        ElseIf OmegaListBox.GetSelected(1) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam02form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("2") = True Then
+        ElseIf OmegaListBox.GetSelected(2) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam03form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("3") = True Then
+        ElseIf OmegaListBox.GetSelected(3) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam04form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("4") = True Then
+        ElseIf OmegaListBox.GetSelected(4) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam05form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("5") = True Then
+        ElseIf OmegaListBox.GetSelected(5) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam06form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("6") = True Then
+        ElseIf OmegaListBox.GetSelected(6) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam07form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("7") = True Then
+        ElseIf OmegaListBox.GetSelected(7) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam08form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("8") = True Then
+        ElseIf OmegaListBox.GetSelected(8) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam09form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("9") = True Then
+        ElseIf OmegaListBox.GetSelected(9) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam10form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("10") = True Then
+        ElseIf OmegaListBox.GetSelected(10) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam11form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("11") = True Then
+        ElseIf OmegaListBox.GetSelected(11) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam12form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("12") = True Then
+        ElseIf OmegaListBox.GetSelected(12) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam13form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("13") = True Then
+        ElseIf OmegaListBox.GetSelected(13) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam14form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("14") = True Then
+        ElseIf OmegaListBox.GetSelected(14) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam15form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("15") = True Then
+        ElseIf OmegaListBox.GetSelected(15) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam16form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("16") = True Then
+        ElseIf OmegaListBox.GetSelected(16) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam17form.Show()
             Me.Hide()
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("17") = True Then
+        ElseIf OmegaListBox.GetSelected(17) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             omegam18form.Show()
             Me.Hide()
@@ -215,7 +213,7 @@ Public Class omegaform
         ' row 0, "Abandoned", shows mission1capt and hides the other eighteen. Once any row is
         ' picked, this code never shows the overview again. When nothing is selected, no branch
         ' runs and the last caption stays visible.
-        If OmegaListBox.GetSelected("0") = True Then
+        If OmegaListBox.GetSelected(0) = True Then
             mission1capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission2capt.Visible = False
@@ -236,7 +234,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("1") = True Then
+        ElseIf OmegaListBox.GetSelected(1) = True Then
             ' The hide lists in the branches below are in a different order, but each one still
             ' covers all other eighteen boxes. Any new caption must be added to every branch.
             mission2capt.Visible = True
@@ -259,7 +257,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("2") = True Then
+        ElseIf OmegaListBox.GetSelected(2) = True Then
             mission3capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -280,7 +278,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("3") = True Then
+        ElseIf OmegaListBox.GetSelected(3) = True Then
             mission4capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -301,7 +299,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("4") = True Then
+        ElseIf OmegaListBox.GetSelected(4) = True Then
             mission5capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -322,7 +320,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("5") = True Then
+        ElseIf OmegaListBox.GetSelected(5) = True Then
             mission6capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -343,7 +341,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("6") = True Then
+        ElseIf OmegaListBox.GetSelected(6) = True Then
             mission7capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -364,7 +362,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("7") = True Then
+        ElseIf OmegaListBox.GetSelected(7) = True Then
             mission8capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -385,7 +383,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("8") = True Then
+        ElseIf OmegaListBox.GetSelected(8) = True Then
             mission9capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -406,7 +404,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("9") = True Then
+        ElseIf OmegaListBox.GetSelected(9) = True Then
             mission10capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -427,7 +425,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("10") = True Then
+        ElseIf OmegaListBox.GetSelected(10) = True Then
             mission11capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -448,7 +446,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("11") = True Then
+        ElseIf OmegaListBox.GetSelected(11) = True Then
             mission12capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -469,7 +467,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("12") = True Then
+        ElseIf OmegaListBox.GetSelected(12) = True Then
             mission13capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -490,7 +488,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("13") = True Then
+        ElseIf OmegaListBox.GetSelected(13) = True Then
             mission14capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -511,7 +509,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("14") = True Then
+        ElseIf OmegaListBox.GetSelected(14) = True Then
             mission15capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -532,7 +530,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("15") = True Then
+        ElseIf OmegaListBox.GetSelected(15) = True Then
             mission16capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -553,7 +551,7 @@ Public Class omegaform
             mission17capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("16") = True Then
+        ElseIf OmegaListBox.GetSelected(16) = True Then
             mission17capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False
@@ -574,7 +572,7 @@ Public Class omegaform
             mission2capt.Visible = False
             mission18capt.Visible = False
             Exit Sub
-        ElseIf OmegaListBox.GetSelected("17") = True Then
+        ElseIf OmegaListBox.GetSelected(17) = True Then
             mission18capt.Visible = True
             omegaoverviewcapt.Visible = False
             mission1capt.Visible = False

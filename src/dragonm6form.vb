@@ -1,5 +1,5 @@
 ''' <summary>
-''' Briefing form for one mission; it hides itself and hands control back to dragonform.
+''' Briefing form for one mission; it closes itself and hands control back to dragonform.
 ''' </summary>
 Public Class dragonm6form
 

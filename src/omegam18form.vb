@@ -52,7 +52,7 @@ Public Class omegam18form
         End Try
 
         Me.Close()
-        omegaform.Show()   ' Show's the MainForm in the Application
+        omegaform.Show()
     End Sub
     Private Sub OmegamNextBtn_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OmegamNextBtn.MouseEnter
 

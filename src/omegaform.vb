@@ -56,9 +56,9 @@ Public Class omegaform
     Private Sub OmegaNextBtn_Click(ByVal sender As System.Object, _
                    ByVal e As System.EventArgs) Handles OmegaNextBtn.Click
 
-        ' GetSelected throws ArgumentOutOfRangeException for an index at or past Items.Count. A chain that reaches a higher index therefore needs the
-        ' list to keep all eighteen items. Only one row can be selected here, so at most one
-        ' branch matches.
+        ' GetSelected throws ArgumentOutOfRangeException for an index at or past Items.Count. A
+        ' chain that reaches a higher index therefore needs the list to keep all eighteen items.
+        ' Only one row can be selected here, so at most one branch matches.
         If OmegaListBox.GetSelected(0) = True Then
             My.Computer.Audio.Play(My.Resources.cornrclk, AudioPlayMode.WaitToComplete)
             ' The briefing form is shown before this one is hidden, so some launcher window is
